@@ -35,14 +35,14 @@ Partial Public Class frmMain
             strMessageBox = "Position : P[" & intRobotPosNo & "] ~ P[" & intRobotPosNo + (intPosCount - 1) & "]"
             strMessageBox = strMessageBox & vbCrLf & "MoveParam : P[" & CInt(txtMoveParam.Text) & "] ~ P[" & CInt(txtMoveParam.Text) + (intPosCount - 1) & "]"
 
-            ' CheckState is read as a Boolean, so Indeterminate counts as checked, the same as
-            ' Checked.
-            If chkJ7PosNo.CheckState Then
+            ' The write tab's check boxes decide, the ones the write loop tests. CheckState is read
+            ' as a Boolean, so Indeterminate counts as checked, the same as Checked.
+            If chkJ7PosNoW.CheckState Then
                 intJ7PosNo = CInt(txtJ7PosNoW.Text)
                 strMessageBox = strMessageBox & vbCrLf & "J7 : F[" & intJ7PosNo & "] ~ F[" & intJ7PosNo + (intPosCount - 1) & "]"
             End If
 
-            If chkJ8PosNo.CheckState Then
+            If chkJ8PosNoW.CheckState Then
                 intJ8PosNo = CInt(txtJ8PosNoW.Text)
                 strMessageBox = strMessageBox & vbCrLf & "J8 : F[" & intJ8PosNo & "] ~ F[" & intJ8PosNo + (intPosCount - 1) & "]"
             End If
