@@ -41,7 +41,7 @@ Public Class FrmMainTests
     End Sub
 
     ' Teaches P10..P14 (positions), P20..P24 (areas) and F30..F34 (J7), then connects.
-    Private Function TeachAndConnect() As String()
+    Private Sub TeachAndConnect()
         Dim taught As New List(Of String)
         For k As Integer = 0 To 4
             taught.Add($"P{10 + k}={100 + 10 * k},{200 + 10 * k},{300 + 10 * k},{k},{2 * k},{3 * k},{5 + k}")
@@ -50,8 +50,7 @@ Public Class FrmMainTests
         Next
         File.WriteAllLines("RC0.txt", taught)
         Connect()
-        Return taught.ToArray()
-    End Function
+    End Sub
 
     Private Function Read(ByVal ParamArray answers() As String) As List(Of String)
         m_form.txtPositionCount.Text = "5"
@@ -81,8 +80,8 @@ Public Class FrmMainTests
         Return row.Cells.Cast(Of DataGridViewCell)().Select(Function(c) CStr(c.Value)).ToArray()
     End Function
 
-    Private Shared Function Memory() As Dictionary(Of String, String)
-        Return File.ReadAllLines("RC0.txt").ToDictionary(Function(l) l.Split("="c)(0), Function(l) l.Split("="c)(1))
+    Private Shared Function Memory(ByVal lines As String()) As Dictionary(Of String, String)
+        Return lines.ToDictionary(Function(l) l.Split("="c)(0), Function(l) l.Split("="c)(1))
     End Function
 
     Private Shared Function Numbers(ByVal ParamArray values() As Single) As String
@@ -208,7 +207,6 @@ Public Class FrmMainTests
 
     <Test()>
     Public Sub VariableWrite_WritesPathToController()
-        Dim taught As String() = Nothing
         ReadAndCorrect()
         Dim before As String() = File.ReadAllLines("RC0.txt")
         Assert.That(Click(m_form.btnVariableWrite, "Cancel"), Has.Count.EqualTo(1))
@@ -220,7 +218,7 @@ Public Class FrmMainTests
             "Area : P[400] ~ P[402]" & vbCrLf & "AreaData : P[500] ~ P[502]" & vbCrLf & "AreaJ7 : F[600] ~ F[602]",
             "Variable Write Complete!"}))
 
-        Dim expected As Dictionary(Of String, String) = before.ToDictionary(Function(l) l.Split("="c)(0), Function(l) l.Split("="c)(1))
+        Dim expected As Dictionary(Of String, String) = Memory(before)
         For i As Integer = 0 To 8
             expected("P" & 100 + i) = Numbers(100 + 5 * i, 200 + 5 * i, 300 + 5 * i, i / 2, i, 1.5 * i, 5 + i \ 2)
             expected("P" & 200 + i) = Numbers(100, If(i <= 1 Or i = 8, 1, 0), 2, 0, 0, 0, 0)
@@ -233,7 +231,7 @@ Public Class FrmMainTests
             expected("F" & 299 + k) = Numbers(10 * k + 0.5)
             expected("F" & 599 + k) = Numbers(1 + k)
         Next
-        Assert.That(Memory(), [Is].EquivalentTo(expected))
+        Assert.That(Memory(File.ReadAllLines("RC0.txt")), [Is].EquivalentTo(expected))
     End Sub
 
     <Test()>
@@ -245,7 +243,7 @@ Public Class FrmMainTests
             "Position : P[100] ~ P[108]" & vbCrLf & "MoveParam : P[200] ~ P[208]" & vbCrLf & vbCrLf &
             "Area : P[400] ~ P[402]" & vbCrLf & "AreaData : P[500] ~ P[502]"))
         Assert.That(prompts(1), [Is].EqualTo("Variable Write Complete!"))
-        Assert.That(Memory().Keys.Where(Function(key) key.StartsWith("F")), [Is].EquivalentTo({"F30", "F31", "F32", "F33", "F34"}))
+        Assert.That(Memory(File.ReadAllLines("RC0.txt")).Keys.Where(Function(key) key.StartsWith("F")), [Is].EquivalentTo({"F30", "F31", "F32", "F33", "F34"}))
     End Sub
 
     <Test()>
