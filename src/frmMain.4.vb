@@ -125,13 +125,15 @@ Partial Public Class frmMain
                     PosVar.Value = New Object() {CSng(dgvAOrbitRow.Cells(10).Value), CSng(dgvAOrbitRow.Cells(11).Value), CSng(dgvAOrbitRow.Cells(12).Value), CSng(dgvAOrbitRow.Cells(13).Value), CInt(dgvAOrbitRow.Cells(16).Value), 0, 0}
 
                     ' In this loop the extra-axis writes depend on the Enabled state of the text
-                    ' boxes rather than the check boxes.
-                    If txtJ7PosNoW.Enabled = True Then
-                        FnoVar.ID = CInt(txtJ7PosNoW.Text) + (CInt(dgvAOrbitRow.Cells(0).Value) - 1)
+                    ' boxes rather than the check boxes. They use the area's own F range, the one the
+                    ' confirmation lists, so the trajectory's F values above stay; the sizes below
+                    ' then take the same F variables.
+                    If txtJ7AreaNo.Enabled = True Then
+                        FnoVar.ID = CInt(txtJ7AreaNo.Text) + (CInt(dgvAOrbitRow.Cells(0).Value) - 1)
                         FnoVar.Value = CSng(dgvAOrbitRow.Cells(8).Value)
                     End If
-                    If txtJ8PosNoW.Enabled = True Then
-                        FnoVar.ID = CInt(txtJ8PosNoW.Text) + (CInt(dgvAOrbitRow.Cells(0).Value) - 1)
+                    If txtJ8AreaNo.Enabled = True Then
+                        FnoVar.ID = CInt(txtJ8AreaNo.Text) + (CInt(dgvAOrbitRow.Cells(0).Value) - 1)
                         FnoVar.Value = CSng(dgvAOrbitRow.Cells(9).Value)
                     End If
                     ' Area extra-axis values come from columns 14 and 15, offset by the area row

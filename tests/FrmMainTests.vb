@@ -227,8 +227,7 @@ Public Class FrmMainTests
         For k As Integer = 1 To 3
             expected("P" & 399 + k) = Numbers(100 + 10 * k, 200 + 10 * k, 300 + 10 * k, k, 2 * k, 3 * k, 5 + k)
             expected("P" & 499 + k) = Numbers(4 + k, 5 + k, 6 + k, 45, 24, 0, 0)
-            ' The area loop writes its rows' J7 over F300..F302 (txtJ7PosNoW is enabled), then F600..F602.
-            expected("F" & 299 + k) = Numbers(10 * k + 0.5)
+            ' F300..F302 keep the path's J7; the area's J7 and then its size go to F600..F602.
             expected("F" & 599 + k) = Numbers(1 + k)
         Next
         Assert.That(Memory(File.ReadAllLines("RC0.txt")), [Is].EquivalentTo(expected))
