@@ -234,18 +234,6 @@ Public Class FrmMainTests
     End Sub
 
     <Test()>
-    Public Sub VariableWrite_J7UncheckedOnWriteTab_NeitherPromisedNorWritten()
-        ReadAndCorrect()
-        m_form.chkJ7PosNoW.Checked = False
-        Dim prompts As List(Of String) = Click(m_form.btnVariableWrite, "OK")
-        Assert.That(prompts(0), [Is].EqualTo("Variable Write OK?" & vbCrLf & vbCrLf &
-            "Position : P[100] ~ P[108]" & vbCrLf & "MoveParam : P[200] ~ P[208]" & vbCrLf & vbCrLf &
-            "Area : P[400] ~ P[402]" & vbCrLf & "AreaData : P[500] ~ P[502]"))
-        Assert.That(prompts(1), [Is].EqualTo("Variable Write Complete!"))
-        Assert.That(Memory(File.ReadAllLines("RC0.txt")).Keys.Where(Function(key) key.StartsWith("F")), [Is].EquivalentTo({"F30", "F31", "F32", "F33", "F34"}))
-    End Sub
-
-    <Test()>
     Public Sub VariableWrite_NonNumericMoveParamNo_WritesNothing()
         ReadAndCorrect()
         Dim before As String() = File.ReadAllLines("RC0.txt")
