@@ -61,7 +61,7 @@ Partial Public Class frmMain
 
         Dim nAREA, nCount As Integer
         Dim nJ7, nJ8 As Integer
-        Dim objPosNo As Object
+        Dim nPosIndex As Integer
         Dim strMSG As String
         Dim nJ7Position, nJ8Position As Single
         Dim nRobotPosNUM As Integer
@@ -104,11 +104,11 @@ Partial Public Class frmMain
                     HereVar = CaoCtrl.AddVariable("P*", "@IfNotMember=True")
                     JntVar = CaoCtrl.AddVariable("F*", "@IfNotMember=True")
 
-                    For objPosNo = 0 To nCount - 1
-                        HereVar.ID = nRobotPosNUM + objPosNo
+                    For nPosIndex = 0 To nCount - 1
+                        HereVar.ID = nRobotPosNUM + nPosIndex
                         P_Elem = HereVar.Value
                         If chkAreaDataNo.CheckState Then
-                            HereVar.ID = (nAREA + objPosNo)
+                            HereVar.ID = (nAREA + nPosIndex)
                             P_Area = HereVar.Value
                         Else
                             ' Without area data every row gets this fixed area, and only its first
@@ -117,27 +117,27 @@ Partial Public Class frmMain
                         End If
 
                         If chkJ7PosNo.CheckState Then
-                            JntVar.ID = (nJ7 + objPosNo)
+                            JntVar.ID = (nJ7 + nPosIndex)
                             nJ7Position = JntVar.Value
                         Else
                             nJ7Position = 0
                         End If
                         If chkJ8PosNo.CheckState Then
-                            JntVar.ID = (nJ8 + objPosNo)
+                            JntVar.ID = (nJ8 + nPosIndex)
                             nJ8Position = JntVar.Value
                         Else
                             nJ8Position = 0
                         End If
                         ' The first and last rows get False and 1 in the two flag columns, and
                         ' middle rows get True and 0. The speed rate is always 100.
-                        If objPosNo = 0 Or objPosNo = nCount - 1 Then
+                        If nPosIndex = 0 Or nPosIndex = nCount - 1 Then
                             ' The position must hold at least seven elements, and non-numeric tool
                             ' or I/O numbers throw on every row.
-                            dgvOriginal.Rows.Add(New String() {objPosNo + 1, P_Elem(0), P_Elem(1), P_Elem(2), P_Elem(3), P_Elem(4), P_Elem(5), P_Elem(6), False, 100, 1, nJ7Position, nJ8Position, CInt(txtToolNo.Text), P_Area(0), P_Area(1), P_Area(2), P_Area(3), P_Area(4), P_Area(5), CInt(txtIONo.Text)})
+                            dgvOriginal.Rows.Add(New String() {nPosIndex + 1, P_Elem(0), P_Elem(1), P_Elem(2), P_Elem(3), P_Elem(4), P_Elem(5), P_Elem(6), False, 100, 1, nJ7Position, nJ8Position, CInt(txtToolNo.Text), P_Area(0), P_Area(1), P_Area(2), P_Area(3), P_Area(4), P_Area(5), CInt(txtIONo.Text)})
                         Else
-                            dgvOriginal.Rows.Add(New String() {objPosNo + 1, P_Elem(0), P_Elem(1), P_Elem(2), P_Elem(3), P_Elem(4), P_Elem(5), P_Elem(6), True, 100, 0, nJ7Position, nJ8Position, CInt(txtToolNo.Text), P_Area(0), P_Area(1), P_Area(2), P_Area(3), P_Area(4), P_Area(5), CInt(txtIONo.Text)})
+                            dgvOriginal.Rows.Add(New String() {nPosIndex + 1, P_Elem(0), P_Elem(1), P_Elem(2), P_Elem(3), P_Elem(4), P_Elem(5), P_Elem(6), True, 100, 0, nJ7Position, nJ8Position, CInt(txtToolNo.Text), P_Area(0), P_Area(1), P_Area(2), P_Area(3), P_Area(4), P_Area(5), CInt(txtIONo.Text)})
                         End If
-                    Next objPosNo
+                    Next nPosIndex
                     btnOrbitCorrection.Enabled = True
                 End If
             Else

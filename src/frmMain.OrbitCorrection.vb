@@ -48,7 +48,7 @@ Partial Public Class frmMain
             dgvPosOrbit.Rows.Clear()
             dgvAreaOrbit.Rows.Clear()
 
-            For i As Object = 0 To UBound(coOrbit)
+            For i As Integer = 0 To UBound(coOrbit)
                 ' The columns follow the original grid order, so slots 9, 10, 7 and 8 come back in
                 ' that order. Slot 9 times 100 turns 0.5 back into 50.
                 dgvPosOrbit.Rows.Add(i + 1, _
@@ -70,10 +70,10 @@ Partial Public Class frmMain
             ' input row count.
             txtPositionCountW.Text = UBound(coOrbit) + 1
 
-            Dim orgAreaCnt As Object = 0
+            Dim orgAreaCnt As Integer = 0
             For Each row As DataGridViewRow In dgvOriginal.Rows
                 '個別領域は連続軌道データに展開はしない
-                If CBool(row.Cells(8).Value) = True Then
+                If CBool(row.Cells(8).Value) Then
                     ' Only rows flagged in cell 8 are listed, numbered in sequence. Flagged rows 1
                     ' and 3 show as 1 and 2.
                     dgvAreaOrbit.Rows.Add(orgAreaCnt + 1, _
@@ -101,7 +101,7 @@ Partial Public Class frmMain
             ' CheckedChanged handlers read it.
             txtTriggerCount.Text = orgAreaCnt
 
-            Dim areaExists As Boolean = If(orgAreaCnt > 0, True, False)
+            Dim areaExists As Boolean = orgAreaCnt > 0
             txtAreaPosNoW.Enabled = areaExists
             txtAreaDataNoW.Enabled = areaExists
             chkJ7PosNoW.CheckState = chkJ7PosNo.CheckState
