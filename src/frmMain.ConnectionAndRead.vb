@@ -1,7 +1,7 @@
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
     Private Sub chkJ7PosNo_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkJ7PosNo.CheckedChanged
@@ -95,21 +95,21 @@ Partial Public Class frmMain
                     ' grid.
                     dgvOriginal.Rows.Clear()
 
-                    Dim HereVar As ORiN2.interop.CAO.CaoVariable
-                    Dim JntVar As ORiN2.interop.CAO.CaoVariable
+                    Dim PosVar As ORiN2.interop.CAO.CaoVariable
+                    Dim FnoVar As ORiN2.interop.CAO.CaoVariable
                     Dim P_Elem() As Single
                     Dim P_Area() As Single
                     ' Positions and areas share one handle, and setting ID before each Value read
                     ' selects the index.
-                    HereVar = CaoCtrl.AddVariable("P*", "@IfNotMember=True")
-                    JntVar = CaoCtrl.AddVariable("F*", "@IfNotMember=True")
+                    PosVar = CaoCtrl.AddVariable("P*", "@IfNotMember=True")
+                    FnoVar = CaoCtrl.AddVariable("F*", "@IfNotMember=True")
 
                     For nPosIndex = 0 To nCount - 1
-                        HereVar.ID = nRobotPosNUM + nPosIndex
-                        P_Elem = HereVar.Value
+                        PosVar.ID = nRobotPosNUM + nPosIndex
+                        P_Elem = PosVar.Value
                         If chkAreaDataNo.CheckState Then
-                            HereVar.ID = (nAREA + nPosIndex)
-                            P_Area = HereVar.Value
+                            PosVar.ID = (nAREA + nPosIndex)
+                            P_Area = PosVar.Value
                         Else
                             ' Without area data every row gets this fixed area, and only its first
                             ' six values reach the grid.
@@ -117,14 +117,14 @@ Partial Public Class frmMain
                         End If
 
                         If chkJ7PosNo.CheckState Then
-                            JntVar.ID = (nJ7 + nPosIndex)
-                            nJ7Position = JntVar.Value
+                            FnoVar.ID = (nJ7 + nPosIndex)
+                            nJ7Position = FnoVar.Value
                         Else
                             nJ7Position = 0
                         End If
                         If chkJ8PosNo.CheckState Then
-                            JntVar.ID = (nJ8 + nPosIndex)
-                            nJ8Position = JntVar.Value
+                            FnoVar.ID = (nJ8 + nPosIndex)
+                            nJ8Position = FnoVar.Value
                         Else
                             nJ8Position = 0
                         End If

@@ -1,4 +1,3 @@
-Imports System.Runtime.InteropServices
 Imports ORiN2.interop
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
