@@ -48,7 +48,7 @@ Partial Public Class frmMain
             End If
 
             ' With a trigger count of zero or less, no area lines are shown.
-            If CInt(txtTriggerCount.Text) > 0 Then
+            If intTriggerCount > 0 Then
                 Dim intAreaPosNo As Integer
                 intAreaPosNo = CInt(txtAreaPosNoW.Text)
 
