@@ -127,7 +127,7 @@ Partial Class frmMain
         Me.No = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.PosX = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.PosY = New System.Windows.Forms.DataGridViewTextBoxColumn
-        Me.PoxZ = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.PosZ = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.PosRX = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.PosRY = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.PosRZ = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -476,7 +476,7 @@ Partial Class frmMain
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.dgvOriginal.ColumnHeadersHeight = 30
         Me.dgvOriginal.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.DisableResizing
-        Me.dgvOriginal.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.No, Me.PosX, Me.PosY, Me.PoxZ, Me.PosRX, Me.PosRY, Me.PosRZ, Me.FIG, Me.Trigger, Me.SpdRate, Me.Path, Me.ExtJ7, Me.ExtJ8, Me.ToolNum, Me.AreaX, Me.AreaY, Me.AreaZ, Me.AreaAngle, Me.AreaJ7, Me.AreaJ8, Me.IONo})
+        Me.dgvOriginal.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.No, Me.PosX, Me.PosY, Me.PosZ, Me.PosRX, Me.PosRY, Me.PosRZ, Me.FIG, Me.Trigger, Me.SpdRate, Me.Path, Me.ExtJ7, Me.ExtJ8, Me.ToolNum, Me.AreaX, Me.AreaY, Me.AreaZ, Me.AreaAngle, Me.AreaJ7, Me.AreaJ8, Me.IONo})
         Me.dgvOriginal.Location = New System.Drawing.Point(0, 135)
         Me.dgvOriginal.MultiSelect = False
         Me.dgvOriginal.Name = "dgvOriginal"
@@ -955,13 +955,13 @@ Partial Class frmMain
         Me.PosY.Name = "PosY"
         Me.PosY.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         '
-        'PoxZ
+        'PosZ
         '
         DataGridViewCellStyle16.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
-        Me.PoxZ.DefaultCellStyle = DataGridViewCellStyle16
-        Me.PoxZ.HeaderText = "PosZ"
-        Me.PoxZ.Name = "PoxZ"
-        Me.PoxZ.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.PosZ.DefaultCellStyle = DataGridViewCellStyle16
+        Me.PosZ.HeaderText = "PosZ"
+        Me.PosZ.Name = "PosZ"
+        Me.PosZ.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         '
         'PosRX
         '

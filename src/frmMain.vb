@@ -40,7 +40,7 @@ Partial Public Class frmMain
 
     Friend WithEvents PosX As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents PosY As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents PoxZ As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PosZ As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents PosRX As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents PosRY As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents PosRZ As System.Windows.Forms.DataGridViewTextBoxColumn
